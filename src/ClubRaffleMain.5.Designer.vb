@@ -1,0 +1,4 @@
+Partial Class ClubRaffleMain
+    Inherits System.Windows.Forms.Form
+
+End Class
