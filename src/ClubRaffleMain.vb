@@ -25,10 +25,10 @@ Partial Public Class ClubRaffleMain
     ''' A single Random serves every draw. New instances created close together can get the same
     ''' time-based seed on .NET Framework.
     ''' </summary>
-    Dim raffleRnd As New Random
+    Public raffleRnd As New Random
     Dim listofPrizes As List(Of String) = New List(Of String)
-    Dim listofTickets As List(Of String) = New List(Of String)
-    Dim revIntPrizes As New List(Of Integer)
+    Public listofTickets As List(Of String) = New List(Of String)
+    Public revIntPrizes As New List(Of Integer)
 
     Public Sub New()
         InitializeComponent()

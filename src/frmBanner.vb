@@ -1,0 +1,3 @@
+Public Class frmBanner
+
+End Class

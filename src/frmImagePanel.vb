@@ -1,0 +1,3 @@
+Public Class frmImagePanel
+
+End Class

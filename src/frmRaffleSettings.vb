@@ -1,0 +1,3 @@
+Public Class frmRaffleSettings
+
+End Class

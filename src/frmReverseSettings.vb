@@ -1,0 +1,3 @@
+Public Class frmReverseSettings
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmScreenSaver
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmScreenSaverSettings
+
+End Class

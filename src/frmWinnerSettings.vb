@@ -1,0 +1,3 @@
+Public Class frmWinnerSettings
+
+End Class
