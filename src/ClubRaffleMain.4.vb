@@ -270,7 +270,7 @@ Partial Public Class ClubRaffleMain
                     Case "Jazz"
                         frameMilliseconds = Int(1000 / My.Settings.ThemeJAZRate)
                     Case "Rainbow"
-                        frameMilliseconds = Int(1000 / My.Settings.ThemeHALRate)
+                        frameMilliseconds = Int(1000 / My.Settings.ThemeRAIRate)
                     Case "Sci-Fi"
                         frameMilliseconds = Int(1000 / My.Settings.ThemeSCIRate)
                     Case "DIY Theme"

@@ -12,9 +12,9 @@ Partial Public Class ClubRaffleMain
     ''' </summary>
     Private Sub loadAnnimationSequence(selectedTheme As String, imageType As String)
         If selectedTheme = "DIY Theme" Then
-            localDirectory = My.Settings.ThemeDIYPath & "\"
+            localDirectory = My.Settings.ThemeDIYPath & IO.Path.DirectorySeparatorChar
         Else
-            localDirectory = My.Application.Info.DirectoryPath & "\Themes\" & selectedTheme & "\"
+            localDirectory = IO.Path.Combine(My.Application.Info.DirectoryPath, "Themes", selectedTheme) & IO.Path.DirectorySeparatorChar
         End If
 
         'remove all sperry re-draws
