@@ -21,6 +21,9 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.ClubRaffle.ClubRaffleMain
+            ' Mono maximises the window only after Load has laid out the panels from ClientSize, so
+            ' the form is given the screen's size first, as Windows does before Load.
+            Me.MainForm.Bounds = Global.System.Windows.Forms.Screen.PrimaryScreen.Bounds
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
