@@ -57,8 +57,8 @@ Partial Class frmAnnimation
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(800, 600)
-        Me.Controls.Add(Me.annimation1)
         Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.annimation1)
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
