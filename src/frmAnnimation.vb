@@ -43,6 +43,14 @@ Public Class frmAnnimation
                 audit.Close()
                 ClubRaffleMain.availPrizes += 1
                 ClubRaffleMain.PrizeOnOffer -= ClubRaffleMain.PrizeDirection
+                ' A resumed draw must not count the absent winner as a prize winner.
+                If My.Settings.ActiveDrawType <> "Reverse" Then
+                    My.Settings.ActiveDrawWinners.RemoveAt(My.Settings.ActiveDrawWinners.Count - 1)
+                ElseIf ClubRaffleMain.revIntDraw > 0 Then
+                    My.Settings.reverseXtraPrize.RemoveAt(My.Settings.reverseXtraPrize.Count - 1)
+                    My.Settings.reverseXtraWinUsed.RemoveAt(My.Settings.reverseXtraWinUsed.Count - 1)
+                End If
+                My.Settings.Save()
             End If
         End If
 

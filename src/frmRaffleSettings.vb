@@ -12,6 +12,13 @@ Public Class frmRaffleSettings
     End Sub
 
     ''' <summary>
+    ''' A row with all four cells blank is no sequence, so clearing a row takes it out.
+    ''' </summary>
+    Private Function isSequence(ByVal seq As DataGridViewRow) As Boolean
+        Return Not seq.IsNewRow AndAlso Trim(seq.Cells(0).Value & seq.Cells(1).Value & seq.Cells(2).Value & seq.Cells(3).Value) <> ""
+    End Function
+
+    ''' <summary>
     ''' Builds the tickets of the sequences in the grid the way RunRaffle_Click does. A sequence
     ''' whose numbers are not whole numbers, or whose first number is above its last, adds nothing
     ''' and fails validation.
@@ -21,7 +28,7 @@ Public Class frmRaffleSettings
         Dim firstNumber As Integer
         Dim lastNumber As Integer
         For Each seq As DataGridViewRow In TicketSeqGrid.Rows
-            If Not seq.IsNewRow Then
+            If isSequence(seq) Then
                 If Not Integer.TryParse(CStr(seq.Cells(2).Value), firstNumber) Or Not Integer.TryParse(CStr(seq.Cells(3).Value), lastNumber) Then
                     errMsg = "The first and last numbers of each ticket sequence must be whole numbers. Please check your ticket sequences."
                     errMsgType = "Ticket Sequence Error"
@@ -96,14 +103,15 @@ Public Class frmRaffleSettings
 
             ' Index 0 holds the number of sequences, then four entries a sequence.
             My.Settings.raffleTicketSeqs.Clear()
-            My.Settings.raffleTicketSeqs.Add((TicketSeqGrid.Rows.Count - 1).ToString())
+            My.Settings.raffleTicketSeqs.Add("0")
             For Each seq As DataGridViewRow In TicketSeqGrid.Rows
-                If Not seq.IsNewRow Then
+                If isSequence(seq) Then
                     For c = 0 To 3
                         My.Settings.raffleTicketSeqs.Add(Trim(CStr(seq.Cells(c).Value)))
                     Next
                 End If
             Next
+            My.Settings.raffleTicketSeqs(0) = ((My.Settings.raffleTicketSeqs.Count - 1) \ 4).ToString()
             My.Settings.raffleTickets = tickets.Count()
 
             My.Settings.raffleReady(2) = IIf(tickets.Count() >= 2, "GoodToGo", "No")
