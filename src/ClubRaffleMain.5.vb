@@ -11,7 +11,7 @@ Partial Public Class ClubRaffleMain
         frmWelcomeSettings.ShowDialog()
         ' The animation form is closed and shown again as an MDI child after the settings dialog
         ' returns.
-        frmAnnimation.Close()
+        frmAnnimation.Dispose()
         frmAnnimation.MdiParent = Me
         frmAnnimation.Show()
     End Sub

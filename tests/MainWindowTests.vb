@@ -1,0 +1,49 @@
+Public Class MainWindowTests
+
+    Private Shared Sub Raise(control As Control, handler As String)
+        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub WelcomeSettingsSaveReopensTheWelcomeScreen()
+        UiThread.Run(Sub()
+                         UiThread.StartProgram()
+                         Dim picture = Path.Combine(Path.GetTempPath(), "welcome.png")
+                         Using image As New Bitmap(40, 20) : image.Save(picture) : End Using
+                         Dim old = ClubRaffle.My.MyProject.Forms.frmAnnimation
+                         Dim save As New Timer With {.Interval = 300, .Enabled = True}
+                         AddHandler save.Tick, Sub()
+                                                   save.Stop()
+                                                   Dim dialog = ClubRaffle.My.MyProject.Forms.frmWelcomeSettings
+                                                   dialog.ImageFilePath.Text = picture
+                                                   dialog.Image40perBtn.Checked = True
+                                                   dialog.WelcomeSettingsSave.PerformClick()
+                                               End Sub
+                         UiThread.Main.WelcomeConfigMenu.PerformClick()
+                         Dim shown = ClubRaffle.My.MyProject.Forms.frmAnnimation
+                         Assert.True(old.IsDisposed)
+                         Assert.True(shown.Visible)
+                         Assert.NotNull(shown.PictureBox1.Image)
+                         Assert.Equal(shown.Width * 40 \ 100, shown.PictureBox1.Width, 1)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnlockedMenuHidesAndTheTopStripBringsItBack()
+        UiThread.Run(Sub()
+                         UiThread.StartProgram()
+                         UiThread.Main.UnLockMenu.PerformClick()
+                         Raise(UiThread.Main.MainMenu, "OnMouseLeave")
+                         Assert.False(UiThread.Main.MainMenu.Visible)
+                         Dim strip = ClubRaffle.My.MyProject.Forms.frmMenuControl
+                         Assert.True(strip.Visible)
+                         Raise(strip, "OnMouseEnter")
+                         Assert.True(UiThread.Main.MainMenu.Visible)
+                         Assert.True(strip.IsDisposed)
+                         UiThread.Main.LockMenu.PerformClick()
+                         Raise(UiThread.Main.MainMenu, "OnMouseLeave")
+                         Assert.True(UiThread.Main.MainMenu.Visible)
+                     End Sub)
+    End Sub
+
+End Class
