@@ -62,7 +62,9 @@ Partial Public Class ClubRaffleMain
             MinTimer.Enabled = True
         End If
         If scrnSaverAfterDraw = True Then
-            ScreenSaver.Interval = scrnSaverAfterDrawWait
+            ' A wait of 0 seconds (the settings allow it) opens the saver straight away; a timer
+            ' interval must be at least 1.
+            ScreenSaver.Interval = Math.Max(scrnSaverAfterDrawWait, 1)
             ScreenSaver.Enabled = True
         End If
     End Sub
