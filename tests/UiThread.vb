@@ -12,6 +12,7 @@ Friend Module UiThread
     Private WithEvents boxCloser As System.Windows.Forms.Timer
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    Private ReadOnly idleHandler As Reflection.MethodInfo = GetType(ClubRaffle.My.MyApplication).GetMethod("EnableFormsAfterDialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     Public ReadOnly Property Main As ClubRaffle.ClubRaffleMain
         Get
@@ -63,12 +64,16 @@ Friend Module UiThread
         WaitFor(Function() Main.MainMenu.Enabled, 8000)
     End Sub
 
-    ''' <summary>Lets timers and events run until the condition holds; False if it never did.</summary>
+    ''' <summary>
+    ''' Lets timers and events run until the condition holds; False if it never did. DoEvents
+    ''' raises no Application.Idle, so the program's idle handler is called here in its place.
+    ''' </summary>
     Public Function WaitFor(condition As Func(Of Boolean), milliseconds As Integer) As Boolean
         Dim clock = Diagnostics.Stopwatch.StartNew()
         Do Until condition()
             If clock.ElapsedMilliseconds > milliseconds Then Return False
             Application.DoEvents()
+            idleHandler.Invoke(ClubRaffle.My.MyProject.Application, {Nothing, EventArgs.Empty})
             Thread.Sleep(10)
         Loop
         Return True
