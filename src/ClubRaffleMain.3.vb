@@ -155,6 +155,7 @@ Partial Public Class ClubRaffleMain
             ' entries it stays negative, so the intermediate check below is skipped.
             Dim maxIPrizeDrawable As Integer = Integer.MinValue
 
+            revIntPrizes.Clear()
             revIntPrizes.Add(0)
             If My.Settings.reverseXtraWin.Count > 1 Then
                 For n = 1 To My.Settings.reverseXtraWin.Count - 1

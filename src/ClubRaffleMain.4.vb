@@ -186,13 +186,12 @@ Partial Public Class ClubRaffleMain
             ' Entry 0 of the prize list is not counted as a prize. The audit and report loops
             ' below also start at index 1, so availPrizes is Count - 1.
             availPrizes = listofPrizes.Count - 1
-            ' Filler entries count as tickets here, so fillers can let a small member file pass
-            ' both checks.
-            If listofTickets.Count < availPrizes Then
+            ' Filler entries count as tickets against the prizes, but not toward the five members.
+            If listofTickets.Count < availPrizes And draw = True Then
                 frmCountdown.Dispose()
                 MsgBox("You have more prizes(" & availPrizes & ") than tickets(" & listofTickets.Count & ") in the draw. Club Raffle can not continue.", MsgBoxStyle.OkCancel, "Error")
                 draw = False
-            ElseIf listofTickets.Count < 5 Then
+            ElseIf listofTickets.Count - extras < 5 And draw = True Then
                 frmCountdown.Dispose()
                 MsgBox("You have less than 5 members specified in your member file. Club Raffle can not continue.", MsgBoxStyle.OkCancel, "Error")
                 draw = False

@@ -315,6 +315,7 @@ Partial Public Class ClubRaffleMain
             My.Settings.reverseSettings.Clear() 'clear the collection of raffle settings from the previous draw
             My.Settings.reverseTickets = 0
             My.Settings.reverseTicketSeqs.Clear()
+            My.Settings.reverseXtraWin.Clear()
             My.Settings.reversePrizeChecked = Nothing
             My.Settings.reverseThemeChecked = Nothing
             'Next, check which prizes have been checked and apply them to the raffle:
@@ -365,6 +366,9 @@ Partial Public Class ClubRaffleMain
                 For t = 0 To My.Settings.autoRev1TicketSeqs.Count - 1
                     My.Settings.reverseTicketSeqs.Add(My.Settings.autoRev1TicketSeqs(t))
                 Next
+                For t = 0 To My.Settings.autoRev1Xtra.Count - 1
+                    My.Settings.reverseXtraWin.Add(My.Settings.autoRev1Xtra(t))
+                Next
             ElseIf autoRafDrawNumber = 2 Then
                 For i = 0 To My.Settings.autoRev2Settings.Count - 1
                     My.Settings.reverseSettings.Add(My.Settings.autoRev2Settings(i))
@@ -373,6 +377,9 @@ Partial Public Class ClubRaffleMain
                 For t = 0 To My.Settings.autoRev2TicketSeqs.Count - 1
                     My.Settings.reverseTicketSeqs.Add(My.Settings.autoRev2TicketSeqs(t))
                 Next
+                For t = 0 To My.Settings.autoRev2Xtra.Count - 1
+                    My.Settings.reverseXtraWin.Add(My.Settings.autoRev2Xtra(t))
+                Next
             ElseIf autoRafDrawNumber = 3 Then
                 For i = 0 To My.Settings.autoRev3Settings.Count - 1
                     My.Settings.reverseSettings.Add(My.Settings.autoRev3Settings(i))
@@ -380,6 +387,9 @@ Partial Public Class ClubRaffleMain
                 My.Settings.reverseTickets = My.Settings.autoRev3Tickets
                 For t = 0 To My.Settings.autoRev3TicketSeqs.Count - 1
                     My.Settings.reverseTicketSeqs.Add(My.Settings.autoRev3TicketSeqs(t))
+                Next
+                For t = 0 To My.Settings.autoRev3Xtra.Count - 1
+                    My.Settings.reverseXtraWin.Add(My.Settings.autoRev3Xtra(t))
                 Next
             End If
             My.Settings.Save()
