@@ -1,0 +1,144 @@
+Imports ClubRaffle.My.MyProject
+
+Public Class DrawKindTests
+
+    ''' <summary>Opens a settings dialog from its menu item and lets fill work on it while it is shown.</summary>
+    Private Shared Sub WithDialog(item As ToolStripMenuItem, fill As Action)
+        Dim t As New Timer With {.Interval = 300, .Enabled = True}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               fill()
+                           End Sub
+        item.PerformClick()
+    End Sub
+
+    ''' <summary>Three prizes, the Halloween theme and tickets A 1 .. A last saved through Reverse Raffle > Settings.</summary>
+    Private Shared Sub SetUpReverse(last As Integer, xtra As String)
+        UiThread.StartProgram()
+        UiThread.Settings.setPrizeList1.Clear()
+        UiThread.Settings.setPrizeList1.AddRange({"Cups", "Gold", "Silver", "Bronze"})
+        UiThread.Main.ReversePrizeListMenu1.PerformClick()
+        UiThread.Main.ReverseThemeMenuBasic1.PerformClick()
+        WithDialog(UiThread.Main.ReverseRafflePropertiesMenu, Sub()
+                                                                  Dim dialog = Forms.frmReverseSettings
+                                                                  dialog.TicketSeqGrid.Rows.Clear()
+                                                                  dialog.TicketSeqGrid.Rows.Add("A", "", "1", last.ToString())
+                                                                  dialog.XtraWins.Text = xtra
+                                                                  dialog.ComboBox1.SelectedItem = "75"
+                                                                  dialog.SaveTextList.PerformClick()
+                                                              End Sub)
+        UiThread.Settings.reverseReady(0) = "GoodToGo"
+        UiThread.Settings.reverseReady(1) = "GoodToGo"
+    End Sub
+
+    Private Shared Function AuditLines() As String()
+        Return File.ReadAllLines(UiThread.Main.auditlog.Replace("\", "/"))
+    End Function
+
+    <Fact>
+    Public Sub MemberDrawDrawsFromTheFileAndTheHouseFillers()
+        UiThread.Run(Sub()
+                         UiThread.StartProgram()
+                         Dim members = Path.Combine(Path.GetTempPath(), "members.txt")
+                         File.WriteAllLines(members, {"Ann", "Bob", "Cat", "Dan", "Eve", "Ann"})
+                         UiThread.Settings.setPrizeList1.Clear()
+                         UiThread.Settings.setPrizeList1.AddRange({"Cups", "Gold", "Silver", "Bronze"})
+                         WithDialog(UiThread.Main.MembersDrawPropertiesMenu, Sub()
+                                                                                 Dim dialog = Forms.frmMembersSettings
+                                                                                 dialog.MemberFilePath.Text = members
+                                                                                 GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog.MemberFilePath, {EventArgs.Empty})
+                                                                                 dialog.NumericUpDown6.Value = 50
+                                                                                 dialog.TextBox1.Text = "House"
+                                                                                 dialog.SaveTextList.PerformClick()
+                                                                                 dialog.MemberList.Items(5) = "Fay"
+                                                                                 File.WriteAllLines(members, {"Ann", "Bob", "Cat", "Dan", "Eve", "Fay"})
+                                                                                 dialog.SaveTextList.PerformClick()
+                                                                             End Sub)
+                         Assert.Contains("duplicate members", UiThread.Messages.Single())
+                         UiThread.Main.MemberPrizeListMenu1.PerformClick()
+                         UiThread.Main.MembersThemeMenuBasic1.PerformClick()
+                         UiThread.Settings.memberReady(0) = "GoodToGo"
+                         UiThread.Settings.memberReady(1) = "GoodToGo"
+                         UiThread.Main.RunMembersDraw.PerformClick()
+                         Assert.True(UiThread.Main.RaffleActive)
+                         ' 6 members at a 50 percent share give 6 fillers.
+                         Assert.Equal(12, UiThread.Main.listofTickets.Count)
+                         Assert.True(UiThread.WaitFor(Function() Not UiThread.Main.RaffleActive, 60000))
+                         Assert.Equal(3, UiThread.Settings.ActiveDrawWinners.Count)
+                         Assert.All(UiThread.Settings.ActiveDrawWinners.Cast(Of String), Sub(w) Assert.Contains(w, {"ANN", "BOB", "CAT", "DAN", "EVE", "FAY", "HOUSE"}))
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReverseRafflePutsTicketsOutAndAwardsTheIntermediatePrize()
+        UiThread.Run(Sub()
+                         SetUpReverse(6, "2")
+                         Dim before = AuditLines().Length
+                         UiThread.Main.RunReverseRaffle.PerformClick()
+                         Assert.True(UiThread.Main.RaffleActive)
+                         Assert.True(UiThread.WaitFor(Function() Not UiThread.Main.RaffleActive, 60000))
+                         ' 6 tickets and 3 prizes: draw 2 wins the intermediate prize, 3 tickets go out.
+                         Assert.Equal(3, AuditLines().Skip(before).Count(Function(l) l.EndsWith("is OUT")))
+                         Assert.Equal(3, File.ReadAllLines(UiThread.Main.rptFile.Replace("\", "/")).Count(Function(l) l.StartsWith("Winner of Prize")))
+                         Assert.Equal({"2"}, UiThread.Settings.reverseXtraWinUsed.Cast(Of String))
+                         Assert.Equal(6, Forms.frmBigBoard.BigBoardFlowPanel.Controls.Cast(Of Button).Count(Function(b) b.BackColor = Color.Red))
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DrawsThatCanNotRunAreRefusedWithOneMessage()
+        UiThread.Run(Sub()
+                         SetUpReverse(3, "3")
+                         UiThread.Main.RunReverseRaffle.PerformClick()
+                         SetUpReverse(8, "1, 2, 3")
+                         UiThread.Main.RunReverseRaffle.PerformClick()
+                         Assert.Contains("Intermediate prize to be drawn (3) greater than or equal to the total number of entries(3)", UiThread.Messages(0))
+                         Assert.Contains("Intermediate prize/s to be drawn (3) greater than the available prizes", UiThread.Messages(1))
+
+                         UiThread.Main.MembersThemeMenuBasic1.PerformClick()
+                         UiThread.Settings.memberReady(0) = "GoodToGo"
+                         UiThread.Settings.memberReady(1) = "GoodToGo"
+                         UiThread.Settings.memberReady(2) = "GoodToGo"
+                         UiThread.Settings.memberSettings(16) = Path.Combine(Path.GetTempPath(), "no-such-members.txt")
+                         UiThread.Main.RunMembersDraw.PerformClick()
+                         ' Three members with a 50 percent filler share are still fewer than five members.
+                         UiThread.Settings.memberSettings(16) = Path.Combine(Path.GetTempPath(), "three-members.txt")
+                         File.WriteAllLines(UiThread.Settings.memberSettings(16), {"Ann", "Bob", "Cat"})
+                         UiThread.Settings.memberSettings(14) = "50"
+                         UiThread.Main.RunMembersDraw.PerformClick()
+                         Assert.Equal(4, UiThread.Messages.Count)
+                         Assert.Contains("member file does not exist", UiThread.Messages(2))
+                         Assert.Contains("less than 5 members", UiThread.Messages(3))
+                         Assert.False(UiThread.Main.RaffleActive)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScheduledReverseDrawStartsFromTheTimerWithItsIntermediatePrizes()
+        UiThread.Run(Sub()
+                         SetUpReverse(4, "2")
+                         If Now.Second >= 57 Then UiThread.Pump(4000)
+                         WithDialog(UiThread.Main.autoRev1Menu, Sub()
+                                                                    Dim dialog = Forms.frmAutoSchedule
+                                                                    dialog.copyFromBTN.PerformClick()
+                                                                    dialog.autoActive.Checked = True
+                                                                    dialog.autoTime.Value = Now
+                                                                    dialog.CheckMon.Checked = Now.DayOfWeek = DayOfWeek.Monday
+                                                                    dialog.CheckTue.Checked = Now.DayOfWeek = DayOfWeek.Tuesday
+                                                                    dialog.CheckWed.Checked = Now.DayOfWeek = DayOfWeek.Wednesday
+                                                                    dialog.CheckThu.Checked = Now.DayOfWeek = DayOfWeek.Thursday
+                                                                    dialog.CheckFri.Checked = Now.DayOfWeek = DayOfWeek.Friday
+                                                                    dialog.CheckSat.Checked = Now.DayOfWeek = DayOfWeek.Saturday
+                                                                    dialog.CheckSun.Checked = Now.DayOfWeek = DayOfWeek.Sunday
+                                                                    dialog.SaveTextList.PerformClick()
+                                                                End Sub)
+                         UiThread.Settings.reverseXtraWin(1) = "0"
+                         GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(UiThread.Main.autoScheduleTimer, {EventArgs.Empty})
+                         Assert.True(UiThread.Main.RaffleActive)
+                         Assert.Equal("2", UiThread.Settings.reverseXtraWin(1))
+                         Assert.True(UiThread.WaitFor(Function() Not UiThread.Main.RaffleActive, 60000))
+                         Assert.Equal({"2"}, UiThread.Settings.reverseXtraWinUsed.Cast(Of String))
+                     End Sub)
+    End Sub
+
+End Class
