@@ -12,9 +12,22 @@ Public Class DrawKindTests
         item.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Starts the program with the Halloween frames beside the runner, where the program looks for
+    ''' its themes under the test runner.
+    ''' </summary>
+    Private Shared Sub Start()
+        UiThread.StartProgram()
+        Dim frames = Path.Combine(ClubRaffle.My.MyProject.Application.Info.DirectoryPath, "Themes", "Halloween")
+        Directory.CreateDirectory(frames)
+        For Each f In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Themes", "Halloween"))
+            File.Copy(f, Path.Combine(frames, Path.GetFileName(f)), True)
+        Next
+    End Sub
+
     ''' <summary>Three prizes, the Halloween theme and tickets A 1 .. A last saved through Reverse Raffle > Settings.</summary>
     Private Shared Sub SetUpReverse(last As Integer, xtra As String)
-        UiThread.StartProgram()
+        Start()
         UiThread.Settings.setPrizeList1.Clear()
         UiThread.Settings.setPrizeList1.AddRange({"Cups", "Gold", "Silver", "Bronze"})
         UiThread.Main.ReversePrizeListMenu1.PerformClick()
@@ -38,7 +51,7 @@ Public Class DrawKindTests
     <Fact>
     Public Sub MemberDrawDrawsFromTheFileAndTheHouseFillers()
         UiThread.Run(Sub()
-                         UiThread.StartProgram()
+                         Start()
                          Dim members = Path.Combine(Path.GetTempPath(), "members.txt")
                          File.WriteAllLines(members, {"Ann", "Bob", "Cat", "Dan", "Eve", "Ann"})
                          UiThread.Settings.setPrizeList1.Clear()
@@ -79,7 +92,9 @@ Public Class DrawKindTests
                          Assert.True(UiThread.WaitFor(Function() Not UiThread.Main.RaffleActive, 60000))
                          ' 6 tickets and 3 prizes: draw 2 wins the intermediate prize, 3 tickets go out.
                          Assert.Equal(3, AuditLines().Skip(before).Count(Function(l) l.EndsWith("is OUT")))
-                         Assert.Equal(3, File.ReadAllLines(UiThread.Main.rptFile.Replace("\", "/")).Count(Function(l) l.StartsWith("Winner of Prize")))
+                         ' Draws started in the same minute share a report, so only this draw's part is counted.
+                         Dim report = File.ReadAllLines(UiThread.Main.rptFile.Replace("\", "/"))
+                         Assert.Equal(3, report.Skip(Array.FindLastIndex(report, Function(l) l.StartsWith("Draw Type"))).Count(Function(l) l.StartsWith("Winner of Prize")))
                          Assert.Equal({"2"}, UiThread.Settings.reverseXtraWinUsed.Cast(Of String))
                          Assert.Equal(6, Forms.frmBigBoard.BigBoardFlowPanel.Controls.Cast(Of Button).Count(Function(b) b.BackColor = Color.Red))
                      End Sub)
