@@ -12,22 +12,9 @@ Public Class DrawKindTests
         item.PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Starts the program with the Halloween frames beside the runner, where the program looks for
-    ''' its themes under the test runner.
-    ''' </summary>
-    Private Shared Sub Start()
-        UiThread.StartProgram()
-        Dim frames = Path.Combine(ClubRaffle.My.MyProject.Application.Info.DirectoryPath, "Themes", "Halloween")
-        Directory.CreateDirectory(frames)
-        For Each f In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Themes", "Halloween"))
-            File.Copy(f, Path.Combine(frames, Path.GetFileName(f)), True)
-        Next
-    End Sub
-
     ''' <summary>Three prizes, the Halloween theme and tickets A 1 .. A last saved through Reverse Raffle > Settings.</summary>
     Private Shared Sub SetUpReverse(last As Integer, xtra As String)
-        Start()
+        UiThread.StartProgram()
         UiThread.Settings.setPrizeList1.Clear()
         UiThread.Settings.setPrizeList1.AddRange({"Cups", "Gold", "Silver", "Bronze"})
         UiThread.Main.ReversePrizeListMenu1.PerformClick()
@@ -51,7 +38,7 @@ Public Class DrawKindTests
     <Fact>
     Public Sub MemberDrawDrawsFromTheFileAndTheHouseFillers()
         UiThread.Run(Sub()
-                         Start()
+                         UiThread.StartProgram()
                          Dim members = Path.Combine(Path.GetTempPath(), "members.txt")
                          File.WriteAllLines(members, {"Ann", "Bob", "Cat", "Dan", "Eve", "Ann"})
                          UiThread.Settings.setPrizeList1.Clear()

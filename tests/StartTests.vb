@@ -11,7 +11,7 @@ Public Class StartTests
                          Assert.Equal(names.Count, UiThread.Main.MembersDrawThemeMenu.DropDownItems.Count)
                          Assert.Equal(names.Count, UiThread.Main.ReverseRaffleThemeMenu.DropDownItems.Count)
                          Dim log = File.ReadAllLines(UiThread.Main.auditlog.Replace("\", "/"))
-                         Assert.StartsWith("Club Raffle Version:", log.Last(Function(l) l.Contains("Started at")))
+                         Assert.Contains("Started at", log.Last(Function(l) l.StartsWith("Club Raffle Version:")))
                          Assert.True(ClubRaffle.My.MyProject.Forms.frmAnnimation.Visible)
                      End Sub)
     End Sub

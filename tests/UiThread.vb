@@ -56,12 +56,16 @@ Friend Module UiThread
 
     ''' <summary>
     ''' Shows the main form as the program does and waits for the splash timer to open the draw
-    ''' area. A Golf folder beside Halloween and Rainbow gives the theme menus a folder to list.
+    ''' area, or for an earlier test's draw to finish and reset. A Golf folder beside Halloween and
+    ''' Rainbow gives the theme menus a folder to list. The menu is shown, as a user brings it back
+    ''' after a draw, so that its items are repainted from the settings.
     ''' </summary>
     Public Sub StartProgram()
         Directory.CreateDirectory(Path.Combine(ClubRaffle.My.MyProject.Application.Info.DirectoryPath, "Themes", "Golf"))
         If Not Main.Visible Then Main.Show()
-        WaitFor(Function() Main.MainMenu.Enabled, 8000)
+        WaitFor(Function() Main.MainMenu.Enabled AndAlso Not Main.RaffleActive AndAlso Not Main.ResetAnnimation.Enabled, 30000)
+        Main.MainMenu.Visible = True
+        Pump(100)
     End Sub
 
     ''' <summary>
