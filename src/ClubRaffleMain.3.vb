@@ -33,8 +33,7 @@ Partial Public Class ClubRaffleMain
 
             frmCountdown.Show()
             ' Open big boards are closed so they are rebuilt with the layout chosen below.
-            If frmBigBoard.Visible Then frmBigBoard.Dispose()
-            If frmBigBoardXtra.Visible Then frmBigBoardXtra.Dispose()
+            If frmBigBoard.Visible Then closeBigBoards()
 
             Dim validator As String = "Good"
             Dim validate As Boolean = True

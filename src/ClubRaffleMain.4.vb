@@ -94,8 +94,7 @@ Partial Public Class ClubRaffleMain
             countdowntxt = "Getting things ready ..."
             countdownsecs = 0
             ' Big board views are closed so they do not stay on screen behind the new draw.
-            If frmBigBoard.Visible Then frmBigBoard.Dispose()
-            If frmBigBoardXtra.Visible Then frmBigBoardXtra.Dispose()
+            If frmBigBoard.Visible Then closeBigBoards()
             frmCountdown.Show()
             ' This seeds the VB random generator from the system timer before tickets are built.
             Randomize()

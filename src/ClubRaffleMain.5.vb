@@ -52,10 +52,7 @@ Partial Public Class ClubRaffleMain
             ' Any big board still showing from a previous draw is disposed before the new one is
             ' set up.
             If frmBigBoard.Visible Then
-                frmBigBoard.Dispose()
-            End If
-            If frmBigBoardXtra.Visible Then
-                frmBigBoardXtra.Dispose()
+                closeBigBoards()
             End If
 
             frmCountdown.Show()

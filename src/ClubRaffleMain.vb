@@ -271,6 +271,17 @@ Partial Public Class ClubRaffleMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' Closes the big boards of an earlier draw and gives the animation back the room they took.
+    ''' </summary>
+    Private Sub closeBigBoards()
+        frmBigBoard.Dispose()
+        If frmBigBoardXtra.Visible Then frmBigBoardXtra.Dispose()
+        AnnimationWidth = screenWidth - IIf(ImagePanelActive, ImagePanelWidth, 0)
+        frmAnnimation.Width = AnnimationWidth
+        MainMenu_VisibleChanged(Me, New EventArgs())
+    End Sub
+
     Private Sub SponsorPanelDisplay(ByVal sender As Object, ByVal e As EventArgs) Handles SponsorPanelTurnOn.Click
         ' Any existing panel is discarded so the new one is built with the current width and side
         ' settings.

@@ -6,8 +6,9 @@ Imports System.IO
 ''' </summary>
 Public Class frmAnnimation
 
-    ' The frame on show in the running round, 0 while no round is running.
-    Dim frameShowing As Integer = 0
+    ' The frame on show in the running round, 0 while no round is running; frmControl's GO
+    ' reads it.
+    Public frameShowing As Integer = 0
 
     Private Sub frmAnnimation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' ResetAnnimation rebuilds this form after each draw, so it is placed from the main form

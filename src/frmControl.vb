@@ -1,8 +1,8 @@
 Public Class frmControl
 
     ''' <summary>
-    ''' After reverse-draw edits, returns the withheld winner to the list and gives back one prize
-    ''' before restarting the animation. Otherwise it just resumes frames. Dispose closes the
+    ''' After reverse-draw edits, returns the withheld winner to the list and gives back the prize
+    ''' of a round whose winner was not yet shown before restarting the animation. Otherwise it just resumes frames. Dispose closes the
     ''' window, which ends board edits.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -12,7 +12,7 @@ Public Class frmControl
             If ClubRaffleMain.WinnerSelectedButNotDisplayed Then
                 ClubRaffleMain.listofTickets.Add(ClubRaffleMain.selectedWinner)
             End If
-            If ClubRaffleMain.prizesActive Then
+            If ClubRaffleMain.prizesActive And frmAnnimation.frameShowing > 0 Then
                 ClubRaffleMain.availPrizes += 1
                 ClubRaffleMain.PrizeOnOffer -= ClubRaffleMain.PrizeDirection
                 If ClubRaffleMain.revIntDraw > 0 Then

@@ -580,6 +580,7 @@ Partial Class frmReverseSettings
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoSize = True
         Me.ClientSize = New System.Drawing.Size(934, 594)
         Me.ControlBox = False
         Me.Controls.Add(Me.GroupBox9)

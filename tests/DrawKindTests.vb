@@ -12,8 +12,11 @@ Public Class DrawKindTests
         item.PerformClick()
     End Sub
 
-    ''' <summary>Three prizes, the Halloween theme and tickets A 1 .. A last saved through Reverse Raffle > Settings.</summary>
-    Private Shared Sub SetUpReverse(last As Integer, xtra As String)
+    ''' <summary>
+    ''' Three prizes, the Halloween theme and tickets A 1 .. A last saved through Reverse Raffle >
+    ''' Settings; with pause, the draw pauses after each round and tickets can be taken off the board.
+    ''' </summary>
+    Private Shared Sub SetUpReverse(last As Integer, xtra As String, Optional pause As Boolean = False)
         UiThread.StartProgram()
         UiThread.Settings.setPrizeList1.Clear()
         UiThread.Settings.setPrizeList1.AddRange({"Cups", "Gold", "Silver", "Bronze"})
@@ -25,6 +28,8 @@ Public Class DrawKindTests
                                                                   dialog.TicketSeqGrid.Rows.Add("A", "", "1", last.ToString())
                                                                   dialog.XtraWins.Text = xtra
                                                                   dialog.ComboBox1.SelectedItem = "75"
+                                                                  dialog.CheckBox6.Checked = pause
+                                                                  dialog.CheckBox10.Checked = pause
                                                                   dialog.SaveTextList.PerformClick()
                                                               End Sub)
         UiThread.Settings.reverseReady(0) = "GoodToGo"
@@ -112,6 +117,41 @@ Public Class DrawKindTests
                          Assert.Contains("member file does not exist", UiThread.Messages(2))
                          Assert.Contains("less than 5 members", UiThread.Messages(3))
                          Assert.False(UiThread.Main.RaffleActive)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GoAfterBoardEditsInAFinishedPrizeRoundDoesNotGiveThePrizeAgain()
+        UiThread.Run(Sub()
+                         SetUpReverse(10, "3", pause:=True)
+                         UiThread.Main.RunReverseRaffle.PerformClick()
+                         Do While UiThread.WaitFor(Function() Forms.frmControl.Visible Or Not UiThread.Main.RaffleActive, 60000) And UiThread.Main.RaffleActive
+                             If UiThread.Settings.reverseXtraWinUsed.Count = 1 And UiThread.Settings.ActiveDrawWinners.Count = 3 Then
+                                 Forms.frmBigBoard.BigBoardFlowPanel.Controls.Cast(Of Button).First(Function(b) b.BackColor = Color.Black).PerformClick()
+                             End If
+                             Forms.frmControl.Button1.PerformClick()
+                         Loop
+                         Dim report = File.ReadAllLines(UiThread.Main.rptFile.Replace("\", "/"))
+                         Dim prizes = report.Skip(Array.FindLastIndex(report, Function(l) l.StartsWith("Draw Type"))).Where(Function(l) l.StartsWith("Winner of Prize")).Select(Function(l) l.Substring(0, 17))
+                         Assert.Equal({"Winner of Prize 3", "Winner of Prize 2", "Winner of Prize 1"}, prizes)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheNextDrawAfterAReverseDrawGetsBackTheRoomOfTheBigBoard()
+        UiThread.Run(Sub()
+                         RaffleTests.PrepareRaffle({"A", "", "1", "3"}, 1)
+                         UiThread.Main.RunRaffle.PerformClick()
+                         Dim area = Forms.frmAnnimation.Size
+                         Assert.True(UiThread.WaitFor(Function() Not UiThread.Main.RaffleActive, 60000))
+                         SetUpReverse(6, "2")
+                         UiThread.Main.RunReverseRaffle.PerformClick()
+                         Assert.True(Forms.frmAnnimation.Width < area.Width)
+                         Assert.True(UiThread.WaitFor(Function() Not UiThread.Main.RaffleActive, 60000))
+                         RaffleTests.PrepareRaffle({"A", "", "1", "3"}, 1)
+                         UiThread.Main.RunRaffle.PerformClick()
+                         Assert.Equal(area, Forms.frmAnnimation.Size)
+                         Assert.True(UiThread.WaitFor(Function() Not UiThread.Main.RaffleActive, 60000))
                      End Sub)
     End Sub
 

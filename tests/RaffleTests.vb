@@ -4,7 +4,7 @@ Public Class RaffleTests
     ''' Saved raffle settings as Raffle > Settings, the prize list and the theme menu leave them,
     ''' with a DIY theme of two blank frames: no countdown, one second between winners.
     ''' </summary>
-    Private Shared Sub PrepareRaffle(seqs As String(), prizes As Integer, Optional multipleWins As String = "False", Optional pause As String = "False")
+    Friend Shared Sub PrepareRaffle(seqs As String(), prizes As Integer, Optional multipleWins As String = "False", Optional pause As String = "False")
         UiThread.StartProgram()
         Dim s = UiThread.Settings
         s.setPrizeList1 = New Specialized.StringCollection From {"Night"}
