@@ -2,8 +2,8 @@ Public Class frmControl
 
     ''' <summary>
     ''' After reverse-draw edits, returns the withheld winner to the list and gives back the prize
-    ''' of a round whose winner was not yet shown before restarting the animation. Otherwise it just resumes frames. Dispose closes the
-    ''' window, which ends board edits.
+    ''' of a round whose winner was not yet shown before restarting the animation. Otherwise it
+    ''' just resumes frames. Dispose closes the window, which ends board edits.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If My.Settings.ActiveDrawType = "Reverse" And ClubRaffleMain.ReverseRedraw Then
