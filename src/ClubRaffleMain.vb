@@ -533,11 +533,11 @@ Partial Public Class ClubRaffleMain
         Dim WinnerPanelHeight As Integer = frmWinners.Height
         frmWinners.Dispose()
         WinnerPanelActive = False
-        ' Closing the winners panel moves the animation up by the panel height plus a 2-pixel gap
-        ' and adds the same amount to its height. For example, Y 150 with a 100-pixel panel
-        ' becomes Y 48, and the height grows by 102.
-        AnnimationPoint = New Point(AnnimationPoint.X, AnnimationPoint.Y - WinnerPanelHeight - 2)
-        AnnimationHeight = AnnimationHeight + WinnerPanelHeight + 2
+        ' Closing the winners panel gives back what WinnersTurnOn took: the animation moves up by
+        ' the panel height and grows by the same amount. For example, Y 150 with a 100-pixel panel
+        ' becomes Y 50, and the height grows by 100.
+        AnnimationPoint = New Point(AnnimationPoint.X, AnnimationPoint.Y - WinnerPanelHeight)
+        AnnimationHeight = AnnimationHeight + WinnerPanelHeight
         ' The sponsor panel's top edge always follows the animation's top edge.
         ImagePanelPoint = New Point(ImagePanelPoint.X, AnnimationPoint.Y)
         If frmAnnimation.Visible Then

@@ -1,6 +1,6 @@
 Public Class MainWindowTests
 
-    Private Shared Sub Raise(control As Control, handler As String)
+    Friend Shared Sub Raise(control As Control, handler As String)
         GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 

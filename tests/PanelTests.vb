@@ -77,4 +77,22 @@ Public Class PanelTests
                      End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ADrawWithoutTheWinnersPanelAfterOneWithItLeavesTheTopStripToTheMenu()
+        UiThread.Run(Sub()
+                         RaffleTests.PrepareRaffle({"A", "", "1", "3"}, 1)
+                         UiThread.Settings.raffleSettings(4) = "True"
+                         UiThread.Main.RunRaffle.PerformClick()
+                         UiThread.StartProgram()
+                         UiThread.Settings.raffleSettings(4) = "False"
+                         UiThread.Main.RunRaffle.PerformClick()
+                         Assert.True(UiThread.WaitFor(Function() Not UiThread.Main.RaffleActive AndAlso Not UiThread.Main.ResetAnnimation.Enabled, 30000))
+                         Dim strip = ClubRaffle.My.MyProject.Forms.frmMenuControl
+                         Assert.Equal(2, strip.Bottom)
+                         Assert.Equal(strip.Bottom, ClubRaffle.My.MyProject.Forms.frmAnnimation.Top)
+                         MainWindowTests.Raise(strip, "OnMouseEnter")
+                         Assert.True(UiThread.Main.MainMenu.Visible)
+                     End Sub)
+    End Sub
+
 End Class
