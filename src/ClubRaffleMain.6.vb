@@ -18,9 +18,10 @@ Partial Public Class ClubRaffleMain
         End If
 
         'remove all sperry re-draws
-        For Each currentControl As PictureBox In frmAnnimation.Controls
+        For Each currentControl As PictureBox In New ArrayList(frmAnnimation.Controls)
             ' annimation1 is kept and reused, while every other picture box is disposed so the
-            ' rebuilt sequence does not stack on the old one.
+            ' rebuilt sequence does not stack on the old one. The loop walks a copy, because each
+            ' Dispose takes a box out of Controls.
             If currentControl.Name = "annimation1" Then
             Else
                 currentControl.Dispose()

@@ -97,13 +97,13 @@ Partial Public Class ClubRaffleMain
     ''' </summary>
     Private Sub drawRecovery(drawType As String)
         If drawType = "Reverse" Then
-            ' Winners are cancelled on the big board and dropped from listofTickets only while the
-            ' big board is visible.
+            ' Tickets already out are dropped from listofTickets, and cancelled on the big board
+            ' when it is visible.
             For i As Integer = 0 To (My.Settings.ActiveDrawWinners.Count - 1) Step 1
                 If frmBigBoard.Visible Then
                     frmBigBoard.cancelTicket(My.Settings.ActiveDrawWinners(i))
-                    listofTickets.Remove(My.Settings.ActiveDrawWinners(i))
                 End If
+                listofTickets.Remove(My.Settings.ActiveDrawWinners(i))
             Next
             For a As Integer = 0 To (My.Settings.reverseXtraPrize.Count - 1) Step 1
                 ' Each restored prize moves PrizeOnOffer one step by PrizeDirection. For example,

@@ -462,15 +462,19 @@ Partial Public Class ClubRaffleMain
         WinnerPanelWidth = screenWidth
         AnnimationWidth = screenWidth
         AnnimationHeight = screenHeight - MainMenu.Height
-        ' The winners panel is closed rather than moved, and WinnerPanelActive is not changed
-        ' here.
+        ' The winners panel is closed rather than moved, and its menu items and flag go to the
+        ' off state.
         If frmWinners.Visible Then
             frmWinners.Dispose()
+            WinnersTurnOn.Visible = True : WinnersTurnOff.Visible = False
+            WinnerPanelActive = False
         End If
 
+        ' A shown banner keeps its height out of the animation area, as BannerTurnOn took it.
         If frmBanner.Visible Then
             frmBanner.Location = BannerPoint
             frmBanner.Size = New Size(BannerWidth, 50)
+            AnnimationHeight -= frmBanner.Height
         End If
         If frmAnnimation.Visible Then
             frmAnnimation.Location = AnnimationPoint

@@ -146,7 +146,7 @@ Public Class frmPrizeList
         'to the layout panel.  using the addprize function via a loop and the list count.  Important to remember that we use the list count minus 1 as prize 1 will normally be stored in the array position 1 
         'not 0 as we want to use the first position in the list for the name. So though there may be 11 entries and only 10 prizes we add 1 so the individual prizes corospond correctly
         'We do need to handle the empty option though - a prize list with a count of 1 should show as 1 prize not 0!
-        'We will need to check what the first entry is - if it is "Empty" we will not fill in the first prize.
+        'We will need to check there is a first entry after the name - if there is none we will not fill in the first prize.
 
         NumberOfPrizes.Value = IIf(listofPrizes.Count - 1 = 0, 1, listofPrizes.Count - 1) 'Number of prizes now pulled directly from the input.
 
@@ -155,9 +155,9 @@ Public Class frmPrizeList
         ' {"Name","A","B","C"} gives 3 prizes, and {"Empty"}, the shape a list has after erasing,
         ' gives 1.
         TotalNumberOfPrizes = 1 'Set so we can add to 
-        ' An erased list holds only "Empty", so it has no entry at position 1. This check leaves
-        ' Prize1 blank instead of reading past the end.
-        If (listofPrizes(0) <> "Empty") Then
+        ' A list that holds only its name, as an erased list holds only "Empty", has no entry at
+        ' position 1. This check leaves Prize1 blank instead of reading past the end.
+        If (listofPrizes.Count > 1) Then
             Prize1.Text = listofPrizes(1) 'default the prize one when we load the form unless prizenfirst position is empty  
         End If
 

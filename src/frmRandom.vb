@@ -10,6 +10,8 @@ Public Class frmRandom
 
     Private Sub GoTestRnd_Click(sender As Object, e As EventArgs) Handles GoTestRnd.Click
 
+        ' The labels of the last run are disposed, as Clear alone would leave their handles open.
+        For Each oldLabel As Control In New ArrayList(FlowLayoutPanel1.Controls) : oldLabel.Dispose() : Next
         FlowLayoutPanel1.Controls.Clear()
         Randomize()
 

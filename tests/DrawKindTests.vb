@@ -93,6 +93,27 @@ Public Class DrawKindTests
     End Sub
 
     <Fact>
+    Public Sub ResumedReverseDrawWithoutTheBigBoardLeavesOutTheTicketsAlreadyOut()
+        UiThread.Run(Sub()
+                         SetUpReverse(8, "5")
+                         UiThread.Settings.reverseSettings(7) = "100"
+                         UiThread.Settings.ActiveDraw = True
+                         UiThread.Settings.ActiveDrawType = "Reverse"
+                         UiThread.Settings.ActiveDrawWinners = New Specialized.StringCollection From {"A 1", "A 2"}
+                         UiThread.Settings.reverseXtraPrize = New Specialized.StringCollection
+                         UiThread.Settings.reverseXtraWinUsed = New Specialized.StringCollection
+                         Dim before = AuditLines().Length
+                         UiThread.Main.RunReverseRaffle.PerformClick()
+                         Assert.Equal(6, UiThread.Main.listofTickets.Count)
+                         Assert.True(UiThread.WaitFor(Function() Not UiThread.Main.RaffleActive, 60000))
+                         ' 6 tickets left and 3 prizes, one of them at draw 5: 3 more tickets go out.
+                         Dim out = AuditLines().Skip(before).Where(Function(l) l.EndsWith("is OUT")).ToList()
+                         Assert.Equal(3, out.Count)
+                         Assert.DoesNotContain(out, Function(l) l.EndsWith(" A 1, is OUT") Or l.EndsWith(" A 2, is OUT"))
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DrawsThatCanNotRunAreRefusedWithOneMessage()
         UiThread.Run(Sub()
                          SetUpReverse(3, "3")

@@ -29,6 +29,24 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub RandomCheckCountsEachEntryAndDisposesTheLastRun()
+        UiThread.Run(Sub()
+                         UiThread.StartProgram()
+                         UiThread.Main.RandomCheckToolStripMenuItem.PerformClick()
+                         Dim check = ClubRaffle.My.MyProject.Forms.frmRandom
+                         check.entries.Value = 4
+                         check.iterations.Value = 400
+                         check.GoTestRnd.PerformClick()
+                         Dim first = check.FlowLayoutPanel1.Controls.Cast(Of Control).ToList()
+                         Assert.Equal(400, first.Sum(Function(l) CInt(l.Text.Split("="c)(1))))
+                         check.GoTestRnd.PerformClick()
+                         Assert.Equal(4, check.FlowLayoutPanel1.Controls.Count)
+                         Assert.All(first, Sub(l) Assert.True(l.IsDisposed))
+                         check.Button1.PerformClick()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UnlockedMenuHidesAndTheTopStripBringsItBack()
         UiThread.Run(Sub()
                          UiThread.StartProgram()

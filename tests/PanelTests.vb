@@ -78,6 +78,23 @@ Public Class PanelTests
     End Sub
 
     <Fact>
+    Public Sub MovingMonitorClosesTheWinnersPanelAndKeepsTheAnimationClearOfTheBanner()
+        UiThread.Run(Sub()
+                         UiThread.StartProgram()
+                         Dim animation = ClubRaffle.My.MyProject.Forms.frmAnnimation
+                         Dim area = animation.Bounds
+                         UiThread.Main.WinnersTurnOn.PerformClick()
+                         UiThread.Main.BannerTurnOn.PerformClick()
+                         UiThread.Main.Monitor1ToolStripMenuItem.PerformClick()
+                         Assert.True(UiThread.Main.WinnersTurnOn.Available)
+                         Assert.False(UiThread.Main.WinnersTurnOff.Available)
+                         Assert.Equal(ClubRaffle.My.MyProject.Forms.frmBanner.Top, animation.Bottom)
+                         UiThread.Main.BannerTurnOff.PerformClick()
+                         Assert.Equal(area, animation.Bounds)
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ADrawWithoutTheWinnersPanelAfterOneWithItLeavesTheTopStripToTheMenu()
         UiThread.Run(Sub()
                          RaffleTests.PrepareRaffle({"A", "", "1", "3"}, 1)

@@ -95,6 +95,41 @@ Public Class RaffleTests
     End Sub
 
     <Fact>
+    Public Sub ReloadingTheThemeReplacesEveryExtraFrame()
+        UiThread.Run(Sub()
+                         PrepareRaffle({"A", "", "1", "3"}, 1)
+                         For f = 3 To 4
+                             Using frame As New Drawing.Bitmap(8, 8) : frame.Save(Path.Combine(UiThread.Settings.ThemeDIYPath, f & ".png"), Drawing.Imaging.ImageFormat.Png) : End Using
+                         Next
+                         UiThread.Main.AnnimationPics = 4
+                         Dim load = GetType(ClubRaffle.ClubRaffleMain).GetMethod("loadAnnimationSequence", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                         load.Invoke(UiThread.Main, {"DIY Theme", ".png"})
+                         load.Invoke(UiThread.Main, {"DIY Theme", ".png"})
+                         Dim frames = ClubRaffle.My.MyProject.Forms.frmAnnimation.Controls.Cast(Of Control).Select(Function(c) c.Name)
+                         Assert.Equal({"annimation1", "annimation2", "annimation3", "annimation4"}, frames.OrderBy(Function(n) n))
+                         UiThread.Main.ResetAnnimation.Enabled = True
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PrizeListStillNamedEmptyKeepsItsFirstPrize()
+        UiThread.Run(Sub()
+                         UiThread.StartProgram()
+                         UiThread.Settings.setPrizeList1 = New Specialized.StringCollection From {"Empty", "TV", "Car"}
+                         Dim shown As String = Nothing
+                         Dim save As New Timer With {.Interval = 300, .Enabled = True}
+                         AddHandler save.Tick, Sub()
+                                                   save.Stop()
+                                                   shown = ClubRaffle.My.MyProject.Forms.frmPrizeList.Prize1.Text
+                                                   ClubRaffle.My.MyProject.Forms.frmPrizeList.SavePrizeList.PerformClick()
+                                               End Sub
+                         UiThread.Main.PrizeListMenu1.PerformClick()
+                         Assert.Equal("TV", shown)
+                         Assert.Equal({"Empty", "TV", "Car"}, UiThread.Settings.setPrizeList1.Cast(Of String)())
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RaffleSettingsRefusesAReversedSequenceAndSavesACorrectedOne()
         UiThread.Run(Sub()
                          UiThread.StartProgram()
