@@ -134,6 +134,8 @@ Public Class frmBigBoard
         sparepixelY = Me.Height - (tickRows * tickHeight)
         pixelCol = 2 'Init becasue Ticket1 is 1
         pixelRow = 1
+        ' With one ticket per row, Ticket1 fills row 1 and the next ticket starts row 2.
+        If tickPerRow = 1 Then pixelCol = 1 : pixelRow = 2
         Ticket1.Width = tickWidth
         Ticket1.Height = tickHeight
         Ticket1.Text = ClubRaffleMain.listofTickets.Item(0)
@@ -205,12 +207,14 @@ Public Class frmBigBoard
             While sz.Height < eachButton.Height - 7 And sz.Width < eachButton.Width - 10 And new_size < 100
 
                 new_size = new_size + 0.25
+                fnt.Dispose()
                 fnt = New Font(eachButton.Font.FontFamily, new_size)
                 sz = gr.MeasureString(txt, fnt)
             End While
 
             new_size = new_size - 0.25
             eachButton.Font = New Font(eachButton.Font.FontFamily, new_size)
+            gr.Dispose() : fnt.Dispose()
 
         Next
     End Sub
@@ -228,8 +232,8 @@ Public Class frmBigBoard
         End If
         If CBool(My.Settings.reverseSettings(14)) And frmControl.Visible Then
             If b.BackColor = Color.Black Then
-                ' At least one more ticket than prizes must stay in the draw.
-                If ticketCount = ClubRaffleMain.availPrizes Then
+                ' A ticket can be taken out only while the draw holds more tickets than prizes.
+                If ticketCount <= ClubRaffleMain.availPrizes Then
                     MsgBox("You must have more tickets to draw from than prizes available.", MsgBoxStyle.OkOnly, "Error")
                     Exit Sub
                 End If

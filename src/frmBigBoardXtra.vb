@@ -122,11 +122,13 @@ Public Class frmBigBoardXtra
             While textstringSize.Height < (ticketButton.Height - 7) And textstringSize.Width < (ticketButton.Width - 10) And sizing < 100
                 sizing += 0.25
                 Dim newfont As New Font(ticketButton.Font.FontFamily, sizing)
+                textFont.Dispose()
                 textFont = newfont
                 textstringSize = g.MeasureString(stringsize, textFont)
             End While
             sizing -= 0.25
             ticketButton.Font = New Font(ticketButton.Font.FontFamily, sizing)
+            g.Dispose() : textFont.Dispose()
         Next
 
     End Sub

@@ -62,6 +62,7 @@ Public Class frmCountdown
         ' Grows one point at a time until the text reaches the button's width or height.
         While sz.Width < Button1.Width And sz.Height < Button1.Height 'loop until
             Size1 += 1                                              'String too big
+            fnt.Dispose()
             Try                                                     'Increment font size
                 fnt = New Font(Button1.Font.FontFamily, Size1)
             Catch
@@ -82,6 +83,7 @@ Public Class frmCountdown
             sz2 = gr2.MeasureString(sTxt2, fnt2)                        'measure string
             While sz2.Width < Button2.Width And sz2.Height < Button2.Height 'loop until
                 Size2 += 1                                              'String too big
+                fnt2.Dispose()
                 Try                                                     'Increment font size
                     fnt2 = New Font(Button2.Font.FontFamily, Size2)
                 Catch
@@ -91,6 +93,7 @@ Public Class frmCountdown
             End While
             Button2.Font = New Font(fnt2.FontFamily, (Size2 - 5))
         End If
+        gr1.Dispose() : gr2.Dispose() : fnt.Dispose()
         Me.BringToFront()
         Me.Refresh()
         If ClubRaffleMain.useSounds Then

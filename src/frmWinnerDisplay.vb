@@ -48,9 +48,9 @@ Public Class frmWinnerDisplay
         End If
 
         Try
-            ' If the chosen family cannot build this font, the default control family is used
-            ' instead.
-            bigfont = New Font(button1.Font.FontFamily, size)   'make as large a font as fits within boundarys
+            ' If the chosen family cannot build this font in the chosen style, the default control
+            ' family is used instead.
+            bigfont = New Font(button1.Font.FontFamily, size, button1.Font.Style)   'make as large a font as fits within boundarys
         Catch
             bigfont = New Font(Control.DefaultFont.FontFamily, size)
         End Try
@@ -62,14 +62,16 @@ Public Class frmWinnerDisplay
         ' height.
         While stringSize.Width < Button1.Width And stringSize.Height < Button1.Height
             size = size + 0.25
+            bigfont.Dispose()
             Try
-                bigfont = New Font(button1.Font.FontFamily, size)  'make as large a font as fits within boundarys
+                bigfont = New Font(button1.Font.FontFamily, size, button1.Font.Style)  'make as large a font as fits within boundarys
             Catch
                 bigfont = New Font(Control.DefaultFont.FontFamily, size)
             End Try
             stringSize = g.MeasureString(name, bigfont)
         End While
-        button1.Font = New Font(bigfont.FontFamily, size - 10) 'leave a margin
+        button1.Font = New Font(bigfont.FontFamily, size - 10, bigfont.Style) 'leave a margin
+        g.Dispose() : bigfont.Dispose()
 
         timer1.Enabled = True
 
