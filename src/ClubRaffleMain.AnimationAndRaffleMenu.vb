@@ -353,19 +353,17 @@ Partial Public Class ClubRaffleMain
     Private Sub RafflePrizeListMenu_Click(sender As Object, e As EventArgs) Handles RafflePrizeListMenu1.Click, RafflePrizeListMenu2.Click, RafflePrizeListMenu3.Click, RafflePrizeListMenu4.Click, RafflePrizeListMenu5.Click, RafflePrizeListMenu6.Click, RafflePrizeListMenu7.Click, RafflePrizeListMenu8.Click, RafflePrizeListMenu9.Click, RafflePrizeListMenu10.Click
         'all prize list events, VB handles lets me assign all these menu items to this ONE event which runs each time any of these are selected
 
-        Dim clickedPrizeList = sender
-
         ' Every tick is cleared first, so at most one prize list is shown as selected.
         For Each lineItem As ToolStripMenuItem In RafflePrizesMenu.DropDownItems
             lineItem.Checked = False
             lineItem.Image = Nothing
         Next
         ' sender is used late-bound as the clicked menu item.
-        clickedPrizeList.Checked = True
-        clickedPrizeList.Image = My.Resources.tick
+        sender.Checked = True
+        sender.Image = My.Resources.tick
         ' The control Name is what gets stored and later matched in checkRafflePrizeLists, so
         ' renaming these menu items breaks a saved selection.
-        My.Settings.rafflePrizeChecked = clickedPrizeList.Name
+        My.Settings.rafflePrizeChecked = sender.Name
 
         ' Reopens the parent menu and then the submenu, so the new tick is visible right after the
         ' click closes them.

@@ -219,7 +219,7 @@ Partial Public Class ClubRaffleMain
             My.Settings.raffleThemeChecked = Nothing
             'Next, check which prizes have been checked and apply them to the raffle:
             For Each prizeCheckItem In RafflePrizesMenu.DropDownItems
-                ' Access is late-bound through CObj. An item without Checked or Image, such as a
+                ' Access is late-bound. An item without Checked or Image, such as a
                 ' separator, throws here, and the empty Catch skips it so the rest of the menu is
                 ' still updated.
                 Try
@@ -227,14 +227,14 @@ Partial Public Class ClubRaffleMain
                     ' item's Text. A prize renamed after the schedule was saved finds no match,
                     ' and the draw is refused with the warning below. Every matching item is
                     ' ticked, but only the Name of the last match is saved.
-                    If CObj(prizeCheckItem).Text = autoPrize Then
-                        CObj(prizeCheckItem).Checked = True
-                        CObj(prizeCheckItem).Image = My.Resources.tick
-                        My.Settings.rafflePrizeChecked = CObj(prizeCheckItem).Name
+                    If prizeCheckItem.Text = autoPrize Then
+                        prizeCheckItem.Checked = True
+                        prizeCheckItem.Image = My.Resources.tick
+                        My.Settings.rafflePrizeChecked = prizeCheckItem.Name
                         autoRafDrawCheck = True
                     Else
-                        CObj(prizeCheckItem).Checked = False
-                        CObj(prizeCheckItem).Image = Nothing
+                        prizeCheckItem.Checked = False
+                        prizeCheckItem.Image = Nothing
                     End If
                 Catch
                 End Try
@@ -242,13 +242,13 @@ Partial Public Class ClubRaffleMain
             'Next, check which theme has been checked:
             For Each themeCheckItem In RaffleThemeMenu.DropDownItems
                 Try
-                    If CObj(themeCheckItem).Text = autoTheme Then
-                        CObj(themeCheckItem).Checked = True
-                        CObj(themeCheckItem).Image = My.Resources.tick
-                        My.Settings.raffleThemeChecked = CObj(themeCheckItem).Name
+                    If themeCheckItem.Text = autoTheme Then
+                        themeCheckItem.Checked = True
+                        themeCheckItem.Image = My.Resources.tick
+                        My.Settings.raffleThemeChecked = themeCheckItem.Name
                     Else
-                        CObj(themeCheckItem).Checked = False
-                        CObj(themeCheckItem).Image = Nothing
+                        themeCheckItem.Checked = False
+                        themeCheckItem.Image = Nothing
                     End If
                 Catch ex As Exception
                 End Try
@@ -325,14 +325,14 @@ Partial Public Class ClubRaffleMain
                 Try
                     ' Only an exact text match with the stored prize makes the draw valid. Every
                     ' matching item is ticked, but only the last match's Name is stored.
-                    If CObj(prizeCheckItem).Text = autoPrize Then
-                        CObj(prizeCheckItem).Checked = True
-                        CObj(prizeCheckItem).Image = My.Resources.tick
-                        My.Settings.reversePrizeChecked = CObj(prizeCheckItem).Name
+                    If prizeCheckItem.Text = autoPrize Then
+                        prizeCheckItem.Checked = True
+                        prizeCheckItem.Image = My.Resources.tick
+                        My.Settings.reversePrizeChecked = prizeCheckItem.Name
                         autoRafDrawCheck = True
                     Else
-                        CObj(prizeCheckItem).Checked = False
-                        CObj(prizeCheckItem).Image = Nothing
+                        prizeCheckItem.Checked = False
+                        prizeCheckItem.Image = Nothing
                     End If
                 Catch
                 End Try
@@ -342,13 +342,13 @@ Partial Public Class ClubRaffleMain
                 Try
                     ' An unmatched theme leaves reverseThemeChecked as Nothing without stopping
                     ' the draw.
-                    If CObj(themeCheckItem).Text = autoTheme Then
-                        CObj(themeCheckItem).Checked = True
-                        CObj(themeCheckItem).Image = My.Resources.tick
-                        My.Settings.reverseThemeChecked = CObj(themeCheckItem).Name
+                    If themeCheckItem.Text = autoTheme Then
+                        themeCheckItem.Checked = True
+                        themeCheckItem.Image = My.Resources.tick
+                        My.Settings.reverseThemeChecked = themeCheckItem.Name
                     Else
-                        CObj(themeCheckItem).Checked = False
-                        CObj(themeCheckItem).Image = Nothing
+                        themeCheckItem.Checked = False
+                        themeCheckItem.Image = Nothing
                     End If
                 Catch ex As Exception
                 End Try
@@ -425,14 +425,14 @@ Partial Public Class ClubRaffleMain
                 Try
                     ' The members draw runs only if a menu item's text equals the stored prize
                     ' text.
-                    If CObj(prizeCheckItem).Text = autoPrize Then
-                        CObj(prizeCheckItem).Checked = True
-                        CObj(prizeCheckItem).Image = My.Resources.tick
-                        My.Settings.memberPrizeChecked = CObj(prizeCheckItem).Name
+                    If prizeCheckItem.Text = autoPrize Then
+                        prizeCheckItem.Checked = True
+                        prizeCheckItem.Image = My.Resources.tick
+                        My.Settings.memberPrizeChecked = prizeCheckItem.Name
                         autoRafDrawCheck = True
                     Else
-                        CObj(prizeCheckItem).Checked = False
-                        CObj(prizeCheckItem).Image = Nothing
+                        prizeCheckItem.Checked = False
+                        prizeCheckItem.Image = Nothing
                     End If
                 Catch
                 End Try
@@ -442,13 +442,13 @@ Partial Public Class ClubRaffleMain
                 Try
                     ' An unmatched theme leaves memberThemeChecked as Nothing and does not stop
                     ' the draw.
-                    If CObj(themeCheckItem).Text = autoTheme Then
-                        CObj(themeCheckItem).Checked = True
-                        CObj(themeCheckItem).Image = My.Resources.tick
-                        My.Settings.memberThemeChecked = CObj(themeCheckItem).Name
+                    If themeCheckItem.Text = autoTheme Then
+                        themeCheckItem.Checked = True
+                        themeCheckItem.Image = My.Resources.tick
+                        My.Settings.memberThemeChecked = themeCheckItem.Name
                     Else
-                        CObj(themeCheckItem).Checked = False
-                        CObj(themeCheckItem).Image = Nothing
+                        themeCheckItem.Checked = False
+                        themeCheckItem.Image = Nothing
                     End If
                 Catch ex As Exception
                 End Try

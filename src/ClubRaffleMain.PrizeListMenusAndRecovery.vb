@@ -99,13 +99,13 @@ Partial Public Class ClubRaffleMain
         If drawType = "Reverse" Then
             ' Tickets already out are dropped from listofTickets, and cancelled on the big board
             ' when it is visible.
-            For i As Integer = 0 To (My.Settings.ActiveDrawWinners.Count - 1) Step 1
+            For i As Integer = 0 To My.Settings.ActiveDrawWinners.Count - 1
                 If frmBigBoard.Visible Then
                     frmBigBoard.cancelTicket(My.Settings.ActiveDrawWinners(i))
                 End If
                 listofTickets.Remove(My.Settings.ActiveDrawWinners(i))
             Next
-            For a As Integer = 0 To (My.Settings.reverseXtraPrize.Count - 1) Step 1
+            For a As Integer = 0 To My.Settings.reverseXtraPrize.Count - 1
                 ' Each restored prize moves PrizeOnOffer one step by PrizeDirection. For example,
                 ' starting at 10 with a direction of -1, three saved prizes are shown as 9, 8 and
                 ' 7.
@@ -113,7 +113,7 @@ Partial Public Class ClubRaffleMain
                 frmWinners.showWinner(My.Settings.reverseXtraPrize(a), PrizeOnOffer)
                 availPrizes -= 1
             Next
-            For b As Integer = 0 To (My.Settings.reverseXtraWinUsed.Count - 1) Step 1
+            For b As Integer = 0 To My.Settings.reverseXtraWinUsed.Count - 1
                 ' Index 0 is never checked, so revIntPrizes must hold at least 21 items.
                 ' Integer.Parse throws if a saved entry is not numeric.
                 For c As Integer = 1 To 20
@@ -125,7 +125,7 @@ Partial Public Class ClubRaffleMain
 
         Else
 
-            For i As Integer = 0 To (My.Settings.ActiveDrawWinners.Count - 1) Step 1
+            For i As Integer = 0 To My.Settings.ActiveDrawWinners.Count - 1
                 ' PrizeOnOffer and availPrizes advance even when frmWinners is hidden, so the
                 ' counters stay in step with the saved winners.
                 PrizeOnOffer += PrizeDirection
