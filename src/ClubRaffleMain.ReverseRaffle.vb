@@ -290,16 +290,16 @@ Partial Public Class ClubRaffleMain
             End If
             AnnimationTheme = ""
             Dim cont As Boolean = True
-            Dim somethingElse As Object
+            Dim themeItem As Object
             Dim frame As Integer
             If Not annimationOFF Then
                 useSounds = My.Settings.reverseSettings(16)
                 'detect which theme was selected
                 AnnimationPics = 0
-                For Each somethingElse In ReverseRaffleThemeMenu.DropDownItems
-                    If TypeOf somethingElse Is ToolStripMenuItem Then
-                        If somethingElse.Checked Then
-                            AnnimationTheme = somethingElse.Text
+                For Each themeItem In ReverseRaffleThemeMenu.DropDownItems
+                    If TypeOf themeItem Is ToolStripMenuItem Then
+                        If themeItem.Checked Then
+                            AnnimationTheme = themeItem.Text
                             If AnnimationTheme = "DIY Theme" Then
                                 localDirectory = My.Settings.ThemeDIYPath & "\"
 

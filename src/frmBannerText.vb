@@ -3,17 +3,17 @@ Public Class frmBannerText
     Private Sub frmBannerText_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only the first ten stored items are shown. With fewer items, the remaining boxes stay
         ' empty.
-        Dim vcaTotal As Integer = My.Settings.advertText.Count
-        If vcaTotal > 0 Then TextBox1.Text = My.Settings.advertText.Item(0)
-        If vcaTotal > 1 Then TextBox2.Text = My.Settings.advertText.Item(1)
-        If vcaTotal > 2 Then TextBox3.Text = My.Settings.advertText.Item(2)
-        If vcaTotal > 3 Then TextBox4.Text = My.Settings.advertText.Item(3)
-        If vcaTotal > 4 Then TextBox5.Text = My.Settings.advertText.Item(4)
-        If vcaTotal > 5 Then TextBox6.Text = My.Settings.advertText.Item(5)
-        If vcaTotal > 6 Then TextBox7.Text = My.Settings.advertText.Item(6)
-        If vcaTotal > 7 Then TextBox8.Text = My.Settings.advertText.Item(7)
-        If vcaTotal > 8 Then TextBox9.Text = My.Settings.advertText.Item(8)
-        If vcaTotal > 9 Then TextBox10.Text = My.Settings.advertText.Item(9)
+        Dim advertCount As Integer = My.Settings.advertText.Count
+        If advertCount > 0 Then TextBox1.Text = My.Settings.advertText.Item(0)
+        If advertCount > 1 Then TextBox2.Text = My.Settings.advertText.Item(1)
+        If advertCount > 2 Then TextBox3.Text = My.Settings.advertText.Item(2)
+        If advertCount > 3 Then TextBox4.Text = My.Settings.advertText.Item(3)
+        If advertCount > 4 Then TextBox5.Text = My.Settings.advertText.Item(4)
+        If advertCount > 5 Then TextBox6.Text = My.Settings.advertText.Item(5)
+        If advertCount > 6 Then TextBox7.Text = My.Settings.advertText.Item(6)
+        If advertCount > 7 Then TextBox8.Text = My.Settings.advertText.Item(7)
+        If advertCount > 8 Then TextBox9.Text = My.Settings.advertText.Item(8)
+        If advertCount > 9 Then TextBox10.Text = My.Settings.advertText.Item(9)
 
         BannerSample.Font = My.Settings.advertFont
         BannerSample.ForeColor = My.Settings.advertForeColour

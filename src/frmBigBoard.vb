@@ -8,7 +8,7 @@ Public Class frmBigBoard
     
     Public tickRows As Integer
     Public tickPerRow As Integer
-    Public tickCols As Integer
+    Public tickTotal As Integer
     Public tickHeight As Integer
     Public tickWidth As Integer
     Public sparepixelX As Integer
@@ -40,9 +40,9 @@ Public Class frmBigBoard
             Loop
             tickWidth -= 1
         Else 'Normal way to draw
-            tickCols = ClubRaffleMain.bigboardTicks
+            tickTotal = ClubRaffleMain.bigboardTicks
             ' Determine number of tickets per row
-            Select Case tickCols
+            Select Case tickTotal
                 Case Is <= 35
                     tickPerRow = 2
                 Case 36 To 63

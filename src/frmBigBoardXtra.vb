@@ -112,19 +112,18 @@ Public Class frmBigBoardXtra
         ' or 10 of the width, or reaches 100, then steps back once. Example: if 24.25 is the first
         ' size that no longer fits, 24 is used. Text that does not fit at 4 ends at 3.75.
         For Each ticketButton As Button In BigBoardFlowPanel.Controls
-            Dim stringsize As String = ticketButton.Text
+            Dim txt As String = ticketButton.Text
             ' Measures with the button's own Graphics so the size matches how it is drawn.
             Dim g As Graphics = ticketButton.CreateGraphics()
             Dim sizing As Single = 4
             Dim textFont As New Font(ticketButton.Font.FontFamily, sizing)
 
-            textstringSize = g.MeasureString(stringsize, textFont)
+            textstringSize = g.MeasureString(txt, textFont)
             While textstringSize.Height < (ticketButton.Height - 7) And textstringSize.Width < (ticketButton.Width - 10) And sizing < 100
                 sizing += 0.25
-                Dim newfont As New Font(ticketButton.Font.FontFamily, sizing)
                 textFont.Dispose()
-                textFont = newfont
-                textstringSize = g.MeasureString(stringsize, textFont)
+                textFont = New Font(ticketButton.Font.FontFamily, sizing)
+                textstringSize = g.MeasureString(txt, textFont)
             End While
             sizing -= 0.25
             ticketButton.Font = New Font(ticketButton.Font.FontFamily, sizing)

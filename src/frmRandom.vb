@@ -21,7 +21,7 @@ Public Class frmRandom
 
         Dim maxEntries As Integer = Convert.ToInt32(entries.Value) 'get number of entries to use
         Dim maxIterations As Integer = Convert.ToInt32(iterations.Value) 'get number of iterations.
-        Dim si() As Integer = New Integer(maxEntries - 1) {}  'set array to number of entries
+        Dim entryCounts() As Integer = New Integer(maxEntries - 1) {}  'set array to number of entries
 
         'Only show the random results of the last run.
 
@@ -31,7 +31,7 @@ Public Class frmRandom
 
                 ' Rnd returns at least 0 and below 1, so the index stays within 0 to maxEntries -
                 ' 1; with 100 entries, 0.999 gives 99.9, floored to 99.
-                si(Int(maxEntries * Rnd())) += 1 'increment by one
+                entryCounts(Int(maxEntries * Rnd())) += 1 'increment by one
 
             Next
 
@@ -41,7 +41,7 @@ Public Class frmRandom
 
             Dim MyLabel As New Label
             MyLabel.Name = "rstLable" & k 'get the value and place within a label
-            MyLabel.Text = "Entry " & (k + 1) & " = " & si(k)
+            MyLabel.Text = "Entry " & (k + 1) & " = " & entryCounts(k)
             MyLabel.Width = 150
             FlowLayoutPanel1.Controls.Add(MyLabel) 'place each label into the layout panel
 

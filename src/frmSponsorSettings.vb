@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Public Class frmSponsorSettings
 
-    Private Sub CancelTextList_Click(sender As System.Object, e As System.EventArgs) Handles AdvertisingPanelCancel.Click
+    Private Sub AdvertisingPanelCancel_Click(sender As System.Object, e As System.EventArgs) Handles AdvertisingPanelCancel.Click
         Me.Dispose()
     End Sub
 
