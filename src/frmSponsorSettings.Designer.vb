@@ -2,7 +2,7 @@
 Partial Class frmSponsorSettings
     Inherits System.Windows.Forms.Form
 
-    'Overrides is used to clean up components on the form.
+    'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
@@ -17,7 +17,9 @@ Partial Class frmSponsorSettings
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'Do not modify inside of the form editor (use code-behind for this code)
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.SponsorImageFolderDialog = New System.Windows.Forms.FolderBrowserDialog()
